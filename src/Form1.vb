@@ -37,11 +37,7 @@ Public Class Form1
         txtOutput.Text = "You are handsome."
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause wires this to btnClear, whatever the method is called; renaming btnClear
-    ''' means updating Handles too.
-    ''' </summary>
-    Private Sub btnGoofy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         txtOutput.Text = ""
     End Sub
 End Class
